@@ -442,8 +442,8 @@ Partial Public Class MainForm
         EnemyPicture.Visible = False
 
         ' The path is assigned only when it differs, so an unchanged background is not set again.
-        If BackGroundPicture.ImageLocation <> "Data\B1.bmp" Then
-            BackGroundPicture.ImageLocation = "Data\B1.bmp"
+        If BackGroundPicture.ImageLocation <> "Data/B1.bmp" Then
+            BackGroundPicture.ImageLocation = "Data/B1.bmp"
         End If
 
     End Sub

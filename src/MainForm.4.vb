@@ -551,49 +551,49 @@ Partial Public Class MainForm
                 ' leave over. With At 90 and Sp 55, HP is (200 - 145) * 2 = 110. The highest
                 ' possible roll of any regular monster sums to 199, so HP is at least 2.
                 EnemyHp = (200 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E01.bmp"
+                EnemyPicture.ImageLocation = "Data/E01.bmp"
             Case "Dog"
                 EnemyName = "狂犬"
                 EnemyAt = RandomObj.Next(66, 81)
                 EnemySp = RandomObj.Next(96, 111)
                 EnemyAbility = "B"
                 EnemyHp = (200 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E02.bmp"
+                EnemyPicture.ImageLocation = "Data/E02.bmp"
             Case "Bear"
                 EnemyName = "怒り熊"
                 EnemyAt = RandomObj.Next(50, 71)
                 EnemySp = RandomObj.Next(85, 96)
                 EnemyAbility = "Q"
                 EnemyHp = (200 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E03.bmp"
+                EnemyPicture.ImageLocation = "Data/E03.bmp"
             Case "Dragon"
                 EnemyName = "ドラゴン"
                 EnemyAt = RandomObj.Next(110, 131)
                 EnemySp = RandomObj.Next(6, 26)
                 EnemyAbility = "W"
                 EnemyHp = (200 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E04.bmp"
+                EnemyPicture.ImageLocation = "Data/E04.bmp"
             Case "Faerie"
                 EnemyName = "妖精"
                 EnemyAt = RandomObj.Next(70, 86)
                 EnemySp = RandomObj.Next(90, 111)
                 EnemyAbility = "M"
                 EnemyHp = (200 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E05.bmp"
+                EnemyPicture.ImageLocation = "Data/E05.bmp"
             Case "Horse"
                 EnemyName = "暴れ馬"
                 EnemyAt = RandomObj.Next(30, 51)
                 EnemySp = RandomObj.Next(110, 126)
                 EnemyAbility = "S"
                 EnemyHp = (200 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E06.bmp"
+                EnemyPicture.ImageLocation = "Data/E06.bmp"
             Case "Gargoyle"
                 EnemyName = "ガーゴイル"
                 EnemyAt = RandomObj.Next(75, 96)
                 EnemySp = RandomObj.Next(1, 21)
                 EnemyAbility = "D"
                 EnemyHp = (200 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E07.bmp"
+                EnemyPicture.ImageLocation = "Data/E07.bmp"
             Case "Eagle"
                 EnemyName = "大鷲"
                 ' The upper bound is exclusive here too, so attack tops out at 49.
@@ -601,14 +601,14 @@ Partial Public Class MainForm
                 EnemySp = RandomObj.Next(130, 151)
                 EnemyAbility = "C"
                 EnemyHp = (200 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E08.bmp"
+                EnemyPicture.ImageLocation = "Data/E08.bmp"
             Case "Monkey"
                 EnemyName = "猿人間"
                 EnemyAt = RandomObj.Next(65, 86)
                 EnemySp = RandomObj.Next(65, 86)
                 EnemyAbility = "G"
                 EnemyHp = (200 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E09.bmp"
+                EnemyPicture.ImageLocation = "Data/E09.bmp"
             Case "EvilLoad"
                 EnemyName = "魔王"
                 EnemyAt = RandomObj.Next(100, 121)
@@ -617,14 +617,14 @@ Partial Public Class MainForm
                 ' EvilLoad uses a budget of 330; attack and speed of 100 to 120 each give HP
                 ' between 180 and 260.
                 EnemyHp = (330 - (EnemyAt + EnemySp)) * 2
-                EnemyPicture.ImageLocation = "Data\E10.bmp"
+                EnemyPicture.ImageLocation = "Data/E10.bmp"
             Case "TheWorld"
                 EnemyName = "世界"
                 EnemyAt = 200
                 EnemySp = 200
                 EnemyAbility = "E"
                 EnemyHp = 300
-                BackGroundPicture.ImageLocation = "Data\B2.bmp"
+                BackGroundPicture.ImageLocation = "Data/B2.bmp"
                 EnemyPicture.Visible = False
                 RPicture.Visible = False
         End Select

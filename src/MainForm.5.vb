@@ -210,15 +210,15 @@ Partial Public Class MainForm
         Dim RNumber As Int64
         RNumber = Random.Next(11, 32)
         If RNumber <= 30 Then
-            EnemyPicture.ImageLocation = "Data\P" & RNumber & ".bmp"
+            EnemyPicture.ImageLocation = "Data/P" & RNumber & ".bmp"
         Else
             RNumber = Random.Next(1, 11)
             If RNumber = 10 Then
-                EnemyPicture.ImageLocation = "Data\P10.bmp"
+                EnemyPicture.ImageLocation = "Data/P10.bmp"
             Else
                 ' Portraits 1 to 9 are stored with a leading zero, so they need the padded file
                 ' name, while 10 does not.
-                EnemyPicture.ImageLocation = "Data\P0" & RNumber & ".bmp"
+                EnemyPicture.ImageLocation = "Data/P0" & RNumber & ".bmp"
             End If
             ' Each name matches the portrait number drawn above, so the picture and the name
             ' change together.

@@ -212,7 +212,7 @@ Partial Public Class MainForm
         If Player = 1 Or Player = 2 Then
             ' VB's And evaluates both sides, so ImageLocation is read even when Player is 1. The
             ' path must match this exact string for the alternate text.
-            If Player = 2 And BackGroundPicture.ImageLocation = "Data\B2.bmp" Then
+            If Player = 2 And BackGroundPicture.ImageLocation = "Data/B2.bmp" Then
                 SentenceWrite("この世における唯一絶対の存在。")
                 SentenceWrite("決して逆らうことのできない《時間》と")
                 SentenceWrite("決して逃れることのできない《空間》を使役する。")
@@ -221,7 +221,7 @@ Partial Public Class MainForm
             End If
         Else
             ' The image path is parsed by position. Character 5 picks the family and characters 6
-            ' and 7 give the number. For example, "Data\E07.bmp" gives "E" and 7. A path shorter
+            ' and 7 give the number. For example, "Data/E07.bmp" gives "E" and 7. A path shorter
             ' than 8 characters makes Substring throw, and non-digits there make CLng throw.
             Dim FaceNumber As Long = CLng(EnemyPicture.ImageLocation.Substring(6, 2))
             If EnemyPicture.ImageLocation.Substring(5, 1) = "E" Then

@@ -21,50 +21,50 @@ Partial Public Class MainForm
     ''' The preview and the chosen portrait use the handler's path, not the thumbnail's image.
     ''' </summary>
     Private Sub PictureLoad()
-        BackGroundPicture.ImageLocation = "Data\B1.bmp"              '背景の読込み
+        BackGroundPicture.ImageLocation = "Data/B1.bmp"              '背景の読込み
 
-        FaceE1Picture.ImageLocation = "Data\E01.bmp"                 '敵の顔の読込み
-        FaceE2Picture.ImageLocation = "Data\E02.bmp"
-        FaceE3Picture.ImageLocation = "Data\E03.bmp"
-        FaceE4Picture.ImageLocation = "Data\E04.bmp"
-        FaceE5Picture.ImageLocation = "Data\E05.bmp"
-        FaceE6Picture.ImageLocation = "Data\E06.bmp"
-        FaceE7Picture.ImageLocation = "Data\E07.bmp"
-        FaceE8Picture.ImageLocation = "Data\E08.bmp"
-        FaceE9Picture.ImageLocation = "Data\E09.bmp"
-        FaceE10Picture.ImageLocation = "Data\E10.bmp"
+        FaceE1Picture.ImageLocation = "Data/E01.bmp"                 '敵の顔の読込み
+        FaceE2Picture.ImageLocation = "Data/E02.bmp"
+        FaceE3Picture.ImageLocation = "Data/E03.bmp"
+        FaceE4Picture.ImageLocation = "Data/E04.bmp"
+        FaceE5Picture.ImageLocation = "Data/E05.bmp"
+        FaceE6Picture.ImageLocation = "Data/E06.bmp"
+        FaceE7Picture.ImageLocation = "Data/E07.bmp"
+        FaceE8Picture.ImageLocation = "Data/E08.bmp"
+        FaceE9Picture.ImageLocation = "Data/E09.bmp"
+        FaceE10Picture.ImageLocation = "Data/E10.bmp"
 
 
-        Face1Picture.ImageLocation = "Data\P01.bmp"                  '顔の読込み
-        Face2Picture.ImageLocation = "Data\P02.bmp"
-        Face3Picture.ImageLocation = "Data\P03.bmp"
-        Face4Picture.ImageLocation = "Data\P04.bmp"
-        Face5Picture.ImageLocation = "Data\P05.bmp"
-        Face6Picture.ImageLocation = "Data\P06.bmp"
-        Face7Picture.ImageLocation = "Data\P07.bmp"
-        Face8Picture.ImageLocation = "Data\P08.bmp"
-        Face9Picture.ImageLocation = "Data\P09.bmp"
-        Face10Picture.ImageLocation = "Data\P10.bmp"
-        Face11Picture.ImageLocation = "Data\P11.bmp"
-        Face12Picture.ImageLocation = "Data\P12.bmp"
-        Face13Picture.ImageLocation = "Data\P13.bmp"
-        Face14Picture.ImageLocation = "Data\P14.bmp"
-        Face15Picture.ImageLocation = "Data\P15.bmp"
-        Face16Picture.ImageLocation = "Data\P16.bmp"
-        Face17Picture.ImageLocation = "Data\P17.bmp"
-        Face18Picture.ImageLocation = "Data\P18.bmp"
-        Face19Picture.ImageLocation = "Data\P19.bmp"
-        Face20Picture.ImageLocation = "Data\P20.bmp"
-        Face21Picture.ImageLocation = "Data\P21.bmp"
-        Face22Picture.ImageLocation = "Data\P22.bmp"
-        Face23Picture.ImageLocation = "Data\P23.bmp"
-        Face24Picture.ImageLocation = "Data\P24.bmp"
-        Face25Picture.ImageLocation = "Data\P25.bmp"
-        Face26Picture.ImageLocation = "Data\P26.bmp"
-        Face27Picture.ImageLocation = "Data\P27.bmp"
-        Face28Picture.ImageLocation = "Data\P28.bmp"
-        Face29Picture.ImageLocation = "Data\P29.bmp"
-        Face30Picture.ImageLocation = "Data\P30.bmp"
+        Face1Picture.ImageLocation = "Data/P01.bmp"                  '顔の読込み
+        Face2Picture.ImageLocation = "Data/P02.bmp"
+        Face3Picture.ImageLocation = "Data/P03.bmp"
+        Face4Picture.ImageLocation = "Data/P04.bmp"
+        Face5Picture.ImageLocation = "Data/P05.bmp"
+        Face6Picture.ImageLocation = "Data/P06.bmp"
+        Face7Picture.ImageLocation = "Data/P07.bmp"
+        Face8Picture.ImageLocation = "Data/P08.bmp"
+        Face9Picture.ImageLocation = "Data/P09.bmp"
+        Face10Picture.ImageLocation = "Data/P10.bmp"
+        Face11Picture.ImageLocation = "Data/P11.bmp"
+        Face12Picture.ImageLocation = "Data/P12.bmp"
+        Face13Picture.ImageLocation = "Data/P13.bmp"
+        Face14Picture.ImageLocation = "Data/P14.bmp"
+        Face15Picture.ImageLocation = "Data/P15.bmp"
+        Face16Picture.ImageLocation = "Data/P16.bmp"
+        Face17Picture.ImageLocation = "Data/P17.bmp"
+        Face18Picture.ImageLocation = "Data/P18.bmp"
+        Face19Picture.ImageLocation = "Data/P19.bmp"
+        Face20Picture.ImageLocation = "Data/P20.bmp"
+        Face21Picture.ImageLocation = "Data/P21.bmp"
+        Face22Picture.ImageLocation = "Data/P22.bmp"
+        Face23Picture.ImageLocation = "Data/P23.bmp"
+        Face24Picture.ImageLocation = "Data/P24.bmp"
+        Face25Picture.ImageLocation = "Data/P25.bmp"
+        Face26Picture.ImageLocation = "Data/P26.bmp"
+        Face27Picture.ImageLocation = "Data/P27.bmp"
+        Face28Picture.ImageLocation = "Data/P28.bmp"
+        Face29Picture.ImageLocation = "Data/P29.bmp"
+        Face30Picture.ImageLocation = "Data/P30.bmp"
 
     End Sub
     Private Sub LFaceChangeButton_Click(sender As Object, e As EventArgs) Handles LFaceChangeButton.Click
@@ -103,166 +103,166 @@ Partial Public Class MainForm
     ''' that was clicked.
     ''' </summary>
     Private Sub Face1Picture_Click(sender As Object, e As EventArgs) Handles Face1Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P01.bmp"
+        SampleFacePicture.ImageLocation = "Data/P01.bmp"
     End Sub
 
     Private Sub Face2Picture_Click(sender As Object, e As EventArgs) Handles Face2Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P02.bmp"
+        SampleFacePicture.ImageLocation = "Data/P02.bmp"
     End Sub
 
     Private Sub Face3Picture_Click(sender As Object, e As EventArgs) Handles Face3Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P03.bmp"
+        SampleFacePicture.ImageLocation = "Data/P03.bmp"
     End Sub
 
     Private Sub Face4Picture_Click(sender As Object, e As EventArgs) Handles Face4Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P04.bmp"
+        SampleFacePicture.ImageLocation = "Data/P04.bmp"
     End Sub
 
     Private Sub Face5Picture_Click(sender As Object, e As EventArgs) Handles Face5Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P05.bmp"
+        SampleFacePicture.ImageLocation = "Data/P05.bmp"
     End Sub
 
     Private Sub Face6Picture_Click(sender As Object, e As EventArgs) Handles Face6Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P06.bmp"
+        SampleFacePicture.ImageLocation = "Data/P06.bmp"
     End Sub
 
     Private Sub Face7Picture_Click(sender As Object, e As EventArgs) Handles Face7Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P07.bmp"
+        SampleFacePicture.ImageLocation = "Data/P07.bmp"
     End Sub
 
     Private Sub Face8Picture_Click(sender As Object, e As EventArgs) Handles Face8Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P08.bmp"
+        SampleFacePicture.ImageLocation = "Data/P08.bmp"
     End Sub
 
     Private Sub Face9Picture_Click(sender As Object, e As EventArgs) Handles Face9Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P09.bmp"
+        SampleFacePicture.ImageLocation = "Data/P09.bmp"
     End Sub
 
     Private Sub Face10Picture_Click(sender As Object, e As EventArgs) Handles Face10Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P10.bmp"
+        SampleFacePicture.ImageLocation = "Data/P10.bmp"
     End Sub
 
     Private Sub Face11Picture_Click(sender As Object, e As EventArgs) Handles Face11Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P11.bmp"
+        SampleFacePicture.ImageLocation = "Data/P11.bmp"
     End Sub
 
     Private Sub Face12Picture_Click(sender As Object, e As EventArgs) Handles Face12Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P12.bmp"
+        SampleFacePicture.ImageLocation = "Data/P12.bmp"
     End Sub
 
     Private Sub Face13Picture_Click(sender As Object, e As EventArgs) Handles Face13Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P13.bmp"
+        SampleFacePicture.ImageLocation = "Data/P13.bmp"
     End Sub
 
     Private Sub Face14Picture_Click(sender As Object, e As EventArgs) Handles Face14Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P14.bmp"
+        SampleFacePicture.ImageLocation = "Data/P14.bmp"
     End Sub
 
     Private Sub Face15Picture_Click(sender As Object, e As EventArgs) Handles Face15Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P15.bmp"
+        SampleFacePicture.ImageLocation = "Data/P15.bmp"
     End Sub
 
     Private Sub Face16Picture_Click(sender As Object, e As EventArgs) Handles Face16Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P16.bmp"
+        SampleFacePicture.ImageLocation = "Data/P16.bmp"
     End Sub
 
     Private Sub Face17Picture_Click(sender As Object, e As EventArgs) Handles Face17Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P17.bmp"
+        SampleFacePicture.ImageLocation = "Data/P17.bmp"
     End Sub
 
     Private Sub Face18Picture_Click(sender As Object, e As EventArgs) Handles Face18Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P18.bmp"
+        SampleFacePicture.ImageLocation = "Data/P18.bmp"
     End Sub
 
     Private Sub Face19Picture_Click(sender As Object, e As EventArgs) Handles Face19Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P19.bmp"
+        SampleFacePicture.ImageLocation = "Data/P19.bmp"
     End Sub
 
     Private Sub Face20Picture_Click(sender As Object, e As EventArgs) Handles Face20Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P20.bmp"
+        SampleFacePicture.ImageLocation = "Data/P20.bmp"
     End Sub
 
     Private Sub Face21Picture_Click(sender As Object, e As EventArgs) Handles Face21Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P21.bmp"
+        SampleFacePicture.ImageLocation = "Data/P21.bmp"
     End Sub
 
     Private Sub Face22Picture_Click(sender As Object, e As EventArgs) Handles Face22Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P22.bmp"
+        SampleFacePicture.ImageLocation = "Data/P22.bmp"
     End Sub
 
     Private Sub Face23Picture_Click(sender As Object, e As EventArgs) Handles Face23Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P23.bmp"
+        SampleFacePicture.ImageLocation = "Data/P23.bmp"
     End Sub
 
     Private Sub Face24Picture_Click(sender As Object, e As EventArgs) Handles Face24Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P24.bmp"
+        SampleFacePicture.ImageLocation = "Data/P24.bmp"
     End Sub
 
     Private Sub Face25Picture_Click(sender As Object, e As EventArgs) Handles Face25Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P25.bmp"
+        SampleFacePicture.ImageLocation = "Data/P25.bmp"
     End Sub
 
     Private Sub Face26Picture_Click(sender As Object, e As EventArgs) Handles Face26Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P26.bmp"
+        SampleFacePicture.ImageLocation = "Data/P26.bmp"
     End Sub
 
     Private Sub Face27Picture_Click(sender As Object, e As EventArgs) Handles Face27Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P27.bmp"
+        SampleFacePicture.ImageLocation = "Data/P27.bmp"
     End Sub
 
     Private Sub Face28Picture_Click(sender As Object, e As EventArgs) Handles Face28Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P28.bmp"
+        SampleFacePicture.ImageLocation = "Data/P28.bmp"
     End Sub
 
     Private Sub Face29Picture_Click(sender As Object, e As EventArgs) Handles Face29Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P29.bmp"
+        SampleFacePicture.ImageLocation = "Data/P29.bmp"
     End Sub
 
     Private Sub Face30Picture_Click(sender As Object, e As EventArgs) Handles Face30Picture.Click
-        SampleFacePicture.ImageLocation = "Data\P30.bmp"
+        SampleFacePicture.ImageLocation = "Data/P30.bmp"
     End Sub
 
     ''' <summary>
     ''' The path must match the one PictureLoad gives FaceE1Picture.
     ''' </summary>
     Private Sub FaceE1Picture_Click(sender As Object, e As EventArgs) Handles FaceE1Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E01.bmp"
+        SampleFacePicture.ImageLocation = "Data/E01.bmp"
     End Sub
 
     Private Sub FaceE2Picture_Click(sender As Object, e As EventArgs) Handles FaceE2Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E02.bmp"
+        SampleFacePicture.ImageLocation = "Data/E02.bmp"
     End Sub
 
     Private Sub FaceE3Picture_Click(sender As Object, e As EventArgs) Handles FaceE3Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E03.bmp"
+        SampleFacePicture.ImageLocation = "Data/E03.bmp"
     End Sub
 
     Private Sub FaceE4Picture_Click(sender As Object, e As EventArgs) Handles FaceE4Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E04.bmp"
+        SampleFacePicture.ImageLocation = "Data/E04.bmp"
     End Sub
 
     Private Sub FaceE5Picture_Click(sender As Object, e As EventArgs) Handles FaceE5Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E05.bmp"
+        SampleFacePicture.ImageLocation = "Data/E05.bmp"
     End Sub
 
     Private Sub FaceE6Picture_Click(sender As Object, e As EventArgs) Handles FaceE6Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E06.bmp"
+        SampleFacePicture.ImageLocation = "Data/E06.bmp"
     End Sub
 
     Private Sub FaceE7Picture_Click(sender As Object, e As EventArgs) Handles FaceE7Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E07.bmp"
+        SampleFacePicture.ImageLocation = "Data/E07.bmp"
     End Sub
 
     Private Sub FaceE8Picture_Click(sender As Object, e As EventArgs) Handles FaceE8Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E08.bmp"
+        SampleFacePicture.ImageLocation = "Data/E08.bmp"
     End Sub
 
     Private Sub FaceE9Picture_Click(sender As Object, e As EventArgs) Handles FaceE9Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E09.bmp"
+        SampleFacePicture.ImageLocation = "Data/E09.bmp"
     End Sub
 
     Private Sub FaceE10Picture_Click(sender As Object, e As EventArgs) Handles FaceE10Picture.Click
-        SampleFacePicture.ImageLocation = "Data\E10.bmp"
+        SampleFacePicture.ImageLocation = "Data/E10.bmp"
     End Sub
 
     ''' <summary>

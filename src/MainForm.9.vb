@@ -51,8 +51,8 @@ Partial Public Class MainForm
             RName = DataLine.Substring(44, CInt(DataLine.Substring(43, 1)))
             LNameLabel.Text = LName
             RNameLabel.Text = RName
-            LPicture.ImageLocation = "Data\" & DataLine.Substring(50, 3) & ".bmp"
-            RPicture.ImageLocation = "Data\" & DataLine.Substring(53, 3) & ".bmp"
+            LPicture.ImageLocation = "Data/" & DataLine.Substring(50, 3) & ".bmp"
+            RPicture.ImageLocation = "Data/" & DataLine.Substring(53, 3) & ".bmp"
             GameMode = 0
             FreeFightMode = 0
             ToravelMode = 0

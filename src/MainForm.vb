@@ -217,7 +217,7 @@ Partial Public Class MainForm
                 SaveButton.Enabled = False
                 'CPUの名前を保存
                 BackUpDefaultName = RName
-                BackGroundPicture.ImageLocation = "Data\B3.bmp"
+                BackGroundPicture.ImageLocation = "Data/B3.bmp"
             Case "TowerReset"
                 'タワーモードを抜ける
                 MainButton.Enabled = True
@@ -508,8 +508,8 @@ Partial Public Class MainForm
         TowerMode = 0
         ClearFlag = 0
         HighScore = 0
-        LPicture.ImageLocation = "Data\P01.bmp"
-        RPicture.ImageLocation = "Data\P11.bmp"
+        LPicture.ImageLocation = "Data/P01.bmp"
+        RPicture.ImageLocation = "Data/P11.bmp"
         MainButton.Text = "フリーファイト"
         Sentence = "ようこそ！　数値探求へ！"
         'セーブデータのロード
