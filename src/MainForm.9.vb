@@ -18,6 +18,7 @@ Partial Public Class MainForm
 
         If DataLine.Length <> 56 Then
             Sentence = "セーブデータが破損しています。"
+            MessageLabel.Text = Sentence
         Else
             Dim SystemData As Long
             SystemData = DataLine.Substring(0, 2)
