@@ -28,7 +28,7 @@ Public Class JobTests
         Press(Game.MainButton)
         Assert.Equal("戦闘開始！", Game.MessageLabel.Text)
         Dim Captions As New List(Of String)
-        Do While Game.MainButton.Enabled
+        Do While Game.MainButton.Enabled AndAlso Captions.Count < 50
             Captions.Add(Game.MainButton.Text)
             Press(Game.MainButton)
         Loop
@@ -54,13 +54,8 @@ Public Class JobTests
     Public Sub ABattleThatCannotEndIsCalledOffAtNightfall()
         Dim Game As MainForm = StartWith(SaveLine(0, 0, "200/0/100/N", "200/0/100/N"))
         Press(Game.MainButton)
-        Dim Turns As Integer = 0
-        Do While Game.MainButton.Enabled
-            Press(Game.MainButton)
-            Turns += 1
-        Loop
+        Assert.Equal(10, PressOn(Game.MainButton, 30))
         Assert.Equal("日が暮れた。", Game.MessageLabel.Text)
-        Assert.Equal(10, Turns)
         Game.Close()
     End Sub
 
@@ -145,15 +140,13 @@ Public Class JobTests
         Game = StartWith(SaveLine(1, 0, "202/64/135/V", "200/100/100/N"))
         Press(Game.TowerButton)
         Dim Floor As Integer = 1
-        Do
+        For Fight As Integer = 1 To 500
             Assert.StartsWith("現在は" & Floor & "階。" & vbCr & "対戦相手は", Game.MessageLabel.Text)
-            Do While Game.TurnSkipButton.Enabled
-                Press(Game.TurnSkipButton)
-            Loop
+            PressOn(Game.TurnSkipButton)
             If Game.SubButton.Text = "次の階へ" Then Floor += 1
-            If Game.SubButton.Text = "記録の確認" Then Exit Do
+            If Game.SubButton.Text = "記録の確認" Then Exit For
             Press(Game.SubButton)
-        Loop
+        Next
         Press(Game.SubButton)
         Assert.Equal("記録は" & (Floor - 1) & "階でした。" & vbCr & "一度タイトルに戻ってください。", Game.MessageLabel.Text)
         Assert.Equal((Floor - 1) & "階", Game.TowerRecordLabel.Text)

@@ -53,20 +53,17 @@ Public Class ModeRuleTests
         For Attempt As Integer = 1 To 30
             Dim Game As MainForm = StartWith(SaveLine(1, 0, "600/0/0/H", "200/100/100/N"))
             Press(Game.TowerButton)
-            Do
+            For Fight As Integer = 1 To 500
                 Dim Floor As String = Game.MessageLabel.Text.Split(vbCr)(0)
-                Do While Game.TurnSkipButton.Enabled
-                    Press(Game.TurnSkipButton)
-                Loop
+                PressOn(Game.TurnSkipButton)
                 If Game.SubButton.Text = "仕切り直す" Then
                     Press(Game.SubButton)
                     Assert.Equal(Floor, Game.MessageLabel.Text.Split(vbCr)(0))
                     Retried = True
-                    Exit Do
                 End If
-                If Game.SubButton.Text = "記録の確認" Then Exit Do
+                If Retried OrElse Game.SubButton.Text = "記録の確認" Then Exit For
                 Press(Game.SubButton)
-            Loop
+            Next
             Game.Close()
             If Retried Then Exit For
         Next

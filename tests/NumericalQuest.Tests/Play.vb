@@ -51,6 +51,16 @@ Friend Module Play
         Next
     End Sub
 
+    ''' <summary>Presses Button for as long as it can be pressed, at most Limit times; returns how often.</summary>
+    Function PressOn(Button As Button, Optional Limit As Integer = 300) As Integer
+        Dim Times As Integer = 0
+        Do While Button.Enabled AndAlso Times < Limit
+            Button.PerformClick()
+            Times += 1
+        Loop
+        Return Times
+    End Function
+
     ''' <summary>The button of the window with that name, such as "LAbVButton".</summary>
     Function Named(Form As Form, Name As String) As Button
         Return DirectCast(Form.Controls.Find(Name, True).Single(), Button)
@@ -113,9 +123,9 @@ Friend Module Play
     ''' </summary>
     Function Journey(Form As MainForm) As String
         Dim Seen As New Text.StringBuilder()
-        Do
+        For Steps As Integer = 1 To 10000
             Seen.AppendLine(Form.MessageLabel.Text)
-            If Form.SubButton.Text = "旅の終わり" Then Exit Do
+            If Form.SubButton.Text = "旅の終わり" Then Exit For
             Dim Hp As Long = Current(Form.LHpLabel)
             Dim Blow As Long = Current(Form.RAtLabel)
             Dim Lead As Long = Current(Form.LSpLabel) - Current(Form.RSpLabel)
@@ -130,9 +140,9 @@ Friend Module Play
             ElseIf Form.MainButton.Enabled Then
                 Press(Form.MainButton)
             Else
-                Exit Do
+                Exit For
             End If
-        Loop
+        Next
         Return Seen.ToString()
     End Function
 
