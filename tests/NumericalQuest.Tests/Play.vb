@@ -9,9 +9,16 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Play
 
+    ''' <summary>Holds the working folders of this run; the last run's are removed first.</summary>
+    Private ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "NumericalQuest.Tests")
+
+    Sub New()
+        If Directory.Exists(Root) Then Directory.Delete(Root, True)
+    End Sub
+
     ''' <summary>Makes a new working folder with the game's Data folder in it and moves into it.</summary>
     Function NewFolder() As String
-        Dim Folder As String = Path.Combine(Path.GetTempPath(), "NumericalQuest-" & Guid.NewGuid().ToString("N"))
+        Dim Folder As String = Path.Combine(Root, Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(Folder, "Data"))
         For Each Art As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data"))
             File.Copy(Art, Path.Combine(Folder, "Data", Path.GetFileName(Art)))
