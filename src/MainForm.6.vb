@@ -829,6 +829,8 @@ Partial Public Class MainForm
                     TempName &= "レイト"
             End Select
         End If
+        ' A name holds at most 6 characters, as a typed one does, so that Save's fixed places fit.
+        TempName = Mid(TempName, 1, 6)
     End Sub
 
 

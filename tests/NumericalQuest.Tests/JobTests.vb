@@ -198,6 +198,12 @@ Public Class JobTests
         Press(Game.StatusButton)
         Press(Game.LATplus10)
         Press(Game.RAbQButton)
+        ' A few of the auto names are built of more than 6 characters; press until one comes.
+        For Naming As Integer = 1 To 20000
+            Press(Game.RNAMEautoButton)
+            If Len(Game.RNameLabel.Text) > 6 Then Exit For
+        Next
+        Dim AutoName As String = Game.RNameLabel.Text
         Press(Game.ToravelButton)
         Press(Game.SaveButton)
         Pump(Function() Game.MessageLabel.Text = "セーブが完了。")
@@ -207,6 +213,7 @@ Public Class JobTests
         Pump(Function() Game.MessageLabel.Text.StartsWith("おかえり"))
         Assert.Equal("110　/　110", Game.LAtLabel.Text)
         Assert.Equal("120　/　100", Game.RSpLabel.Text)
+        Assert.Equal(AutoName, Game.RNameLabel.Text)
         Game.Close()
     End Sub
 
