@@ -158,28 +158,28 @@ Partial Public Class MainForm
     ''' The current-value label and the initial-value label of a stat both show the same text.
     ''' </summary>
     Private Sub LHPLabel_Click(sender As Object, e As EventArgs) Handles LHpLabel.Click, LDefaultHpLabel.Click
-        LabelChexk(LDefaultHp, LMaxHp, LRealHp, "HP")
+        LabelCheck(LDefaultHp, LMaxHp, LRealHp, "HP")
     End Sub
     Private Sub LATLabel_Click(sender As Object, e As EventArgs) Handles LAtLabel.Click, LDefaultAtLabel.Click
-        LabelChexk(LDefaultAt, LMaxAt, LRealAt, "攻撃値")
+        LabelCheck(LDefaultAt, LMaxAt, LRealAt, "攻撃値")
     End Sub
     Private Sub LSPLabel_Click(sender As Object, e As EventArgs) Handles LSpLabel.Click, LDefaultSpLabel.Click
-        LabelChexk(LDefaultSp, LMaxSp, LRealSp, "速度値")
+        LabelCheck(LDefaultSp, LMaxSp, LRealSp, "速度値")
     End Sub
-    Private Sub RHPRabel_Click(sender As Object, e As EventArgs) Handles RDefaultHpLabel.Click, RHpLabel.Click
-        LabelChexk(RDefaultHp, RMaxHp, RRealHp, "HP")
+    Private Sub RHPLabel_Click(sender As Object, e As EventArgs) Handles RDefaultHpLabel.Click, RHpLabel.Click
+        LabelCheck(RDefaultHp, RMaxHp, RRealHp, "HP")
     End Sub
-    Private Sub RATRabel_Click(sender As Object, e As EventArgs) Handles RDefaultAtLabel.Click, RAtLabel.Click
-        LabelChexk(RDefaultAt, RMaxAt, RRealAt, "攻撃値")
+    Private Sub RATLabel_Click(sender As Object, e As EventArgs) Handles RDefaultAtLabel.Click, RAtLabel.Click
+        LabelCheck(RDefaultAt, RMaxAt, RRealAt, "攻撃値")
     End Sub
-    Private Sub RSPRabel_Click(sender As Object, e As EventArgs) Handles RDefaultSpLabel.Click, RSpLabel.Click
-        LabelChexk(RDefaultSp, RMaxSp, RRealSp, "速度値")
+    Private Sub RSPLabel_Click(sender As Object, e As EventArgs) Handles RDefaultSpLabel.Click, RSpLabel.Click
+        LabelCheck(RDefaultSp, RMaxSp, RRealSp, "速度値")
     End Sub
     ''' <summary>
     ''' Writes one line with the initial, maximum and current values. It writes a second line with
     ''' the current value as a percentage of the maximum.
     ''' </summary>
-    Private Sub LabelChexk(def As Long, max As Long, real As Long, Str As String)
+    Private Sub LabelCheck(def As Long, max As Long, real As Long, Str As String)
         SoftReset()
         SentenceWrite("初期" & Str & def & "　最大値" & max & "　→　現在値" & real)
         ' Long / Long yields a Double, so max = 0 would give Infinity or NaN. The guard drops the

@@ -314,7 +314,7 @@ Partial Public Class MainForm
         End If
         StatusUpDate()
     End Sub
-    Private Sub LASPcenter_Click(sender As Object, e As EventArgs) Handles LSPcenter.Click
+    Private Sub LSPcenter_Click(sender As Object, e As EventArgs) Handles LSPcenter.Click
         If LDefaultHp / 2 + LDefaultAt + LDefaultSp <> 300 Then
             LDefaultSp += 300 - (LDefaultHp / 2 + LDefaultAt + LDefaultSp)
             If LDefaultSp < 0 Then LDefaultSp = 0
@@ -344,7 +344,7 @@ Partial Public Class MainForm
         End If
         StatusUpDate()
     End Sub
-    Private Sub RASPcenter_Click(sender As Object, e As EventArgs) Handles RSPcenter.Click
+    Private Sub RSPcenter_Click(sender As Object, e As EventArgs) Handles RSPcenter.Click
         If RDefaultHp / 2 + RDefaultAt + RDefaultSp <> 300 Then
             RDefaultSp += 300 - (RDefaultHp / 2 + RDefaultAt + RDefaultSp)
             If RDefaultSp < 0 Then RDefaultSp = 0
@@ -382,15 +382,15 @@ Partial Public Class MainForm
         LDefaultAt += 50
         StatusUpDate()
     End Sub
-    Private Sub LSTplus1_Click(sender As Object, e As EventArgs) Handles LSPplus1.Click
+    Private Sub LSPplus1_Click(sender As Object, e As EventArgs) Handles LSPplus1.Click
         LDefaultSp += 1
         StatusUpDate()
     End Sub
-    Private Sub LSTplus10_Click(sender As Object, e As EventArgs) Handles LSPplus10.Click
+    Private Sub LSPplus10_Click(sender As Object, e As EventArgs) Handles LSPplus10.Click
         LDefaultSp += 10
         StatusUpDate()
     End Sub
-    Private Sub LSTplus100_Click(sender As Object, e As EventArgs) Handles LSPplus100.Click
+    Private Sub LSPplus100_Click(sender As Object, e As EventArgs) Handles LSPplus100.Click
         LDefaultSp += 50
         StatusUpDate()
     End Sub
@@ -418,15 +418,15 @@ Partial Public Class MainForm
         LDefaultAt -= 50
         StatusUpDate()
     End Sub
-    Private Sub LSTminus1_Click(sender As Object, e As EventArgs) Handles LSPminus1.Click
+    Private Sub LSPminus1_Click(sender As Object, e As EventArgs) Handles LSPminus1.Click
         LDefaultSp -= 1
         StatusUpDate()
     End Sub
-    Private Sub LSTminus10_Click(sender As Object, e As EventArgs) Handles LSPminus10.Click
+    Private Sub LSPminus10_Click(sender As Object, e As EventArgs) Handles LSPminus10.Click
         LDefaultSp -= 10
         StatusUpDate()
     End Sub
-    Private Sub LSTminus100_Click(sender As Object, e As EventArgs) Handles LSPminus100.Click
+    Private Sub LSPminus100_Click(sender As Object, e As EventArgs) Handles LSPminus100.Click
         LDefaultSp -= 50
         StatusUpDate()
     End Sub
@@ -454,15 +454,15 @@ Partial Public Class MainForm
         RDefaultAt += 50
         StatusUpDate()
     End Sub
-    Private Sub RSTplus1_Click(sender As Object, e As EventArgs) Handles RSPplus1.Click
+    Private Sub RSPplus1_Click(sender As Object, e As EventArgs) Handles RSPplus1.Click
         RDefaultSp += 1
         StatusUpDate()
     End Sub
-    Private Sub RSTplus10_Click(sender As Object, e As EventArgs) Handles RSPplus10.Click
+    Private Sub RSPplus10_Click(sender As Object, e As EventArgs) Handles RSPplus10.Click
         RDefaultSp += 10
         StatusUpDate()
     End Sub
-    Private Sub RSTplus100_Click(sender As Object, e As EventArgs) Handles RSPplus100.Click
+    Private Sub RSPplus100_Click(sender As Object, e As EventArgs) Handles RSPplus100.Click
         RDefaultSp += 50
         StatusUpDate()
     End Sub
@@ -490,15 +490,15 @@ Partial Public Class MainForm
         RDefaultAt -= 50
         StatusUpDate()
     End Sub
-    Private Sub RSTminus1_Click(sender As Object, e As EventArgs) Handles RSPminus1.Click
+    Private Sub RSPminus1_Click(sender As Object, e As EventArgs) Handles RSPminus1.Click
         RDefaultSp -= 1
         StatusUpDate()
     End Sub
-    Private Sub RSTminus10_Click(sender As Object, e As EventArgs) Handles RSPminus10.Click
+    Private Sub RSPminus10_Click(sender As Object, e As EventArgs) Handles RSPminus10.Click
         RDefaultSp -= 10
         StatusUpDate()
     End Sub
-    Private Sub RSTminus100_Click(sender As Object, e As EventArgs) Handles RSPminus100.Click
+    Private Sub RSPminus100_Click(sender As Object, e As EventArgs) Handles RSPminus100.Click
         RDefaultSp -= 50
         StatusUpDate()
     End Sub
