@@ -98,7 +98,6 @@ Partial Public Class MainForm
     Private Async Sub Save()
         Dim DataLine As String
         Dim TextLength As Long
-        Dim DataWrite As String
         DataLine = ClearFlag + 10
         DataLine = DataLine & HighScore + 100
         DataLine = DataLine & LDefaultHp / 2 + 1000
@@ -127,23 +126,20 @@ Partial Public Class MainForm
                 DataLine = DataLine & "ロ"
             Next
         End If
-        DataWrite = LPicture.ImageLocation.Substring(5, 3)
-        DataLine = DataLine & DataWrite
-        DataWrite = RPicture.ImageLocation.Substring(5, 3)
-        DataLine = DataLine & DataWrite
+        DataLine = DataLine & LPicture.ImageLocation.Substring(5, 3)
+        DataLine = DataLine & RPicture.ImageLocation.Substring(5, 3)
         Dim key As Byte() = New Byte(31) {}
         Dim iv As Byte() = New Byte(15) {}
         ' 暗号化
-        Dim ecryptedText As String = Await EncryptToBase64(DataLine, key, iv)
+        Dim encryptedText As String = Await EncryptToBase64(DataLine, key, iv)
         ' バイト配列に変換します。
-        Dim SaveDataEncrypt As Byte() = Encoding.GetEncoding(932).GetBytes(ecryptedText)
-        Dim url As New FileStream("save.dat", FileMode.Create, FileAccess.Write)
-        Call url.Write(SaveDataEncrypt, 0, SaveDataEncrypt.Length)
-        Call url.Close()
+        Dim SaveDataEncrypt As Byte() = Encoding.GetEncoding(932).GetBytes(encryptedText)
+        Dim Fs As New FileStream("save.dat", FileMode.Create, FileAccess.Write)
+        Call Fs.Write(SaveDataEncrypt, 0, SaveDataEncrypt.Length)
+        Call Fs.Close()
 
         Call SoftReset()
-        Dim Sentence = "セーブが完了。"
-        Call SentenceWrite(Sentence)
+        Call SentenceWrite("セーブが完了。")
         Call ImageWrite()
     End Sub
 
@@ -157,9 +153,9 @@ Partial Public Class MainForm
                     Using cs = New CryptoStream(ms, encryptor, CryptoStreamMode.Write)
                         Await cs.WriteAsync(plaintextBytes, 0, plaintextBytes.Length)
                     End Using
-                    Dim ecryptedBytes As Byte() = ms.ToArray()
-                    Console.WriteLine(String.Format("暗号のバイト型配列の長さ={0}", ecryptedBytes.Length))
-                    Return Convert.ToBase64String(ecryptedBytes)
+                    Dim encryptedBytes As Byte() = ms.ToArray()
+                    Console.WriteLine(String.Format("暗号のバイト型配列の長さ={0}", encryptedBytes.Length))
+                    Return Convert.ToBase64String(encryptedBytes)
                 End Using
             End Using
         End Using
