@@ -161,27 +161,21 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub AttackFase()
-        Dim Message As String
-
         Select Case AttackPlayer
             Case 1
                 RRealHp -= Damage
-                Message = LName & "は" & RName & "に" & Damage & "点のダメージを与えた。"
-                SentenceWrite(Message)
+                SentenceWrite(LName & "は" & RName & "に" & Damage & "点のダメージを与えた。")
                 ' Offset fires only when the defender's base speed is above zero.
                 If RRealAb = "O" And RMaxSp > 0 Then Offset(2, Damage)
             Case 2
                 LRealHp -= Damage
-                Message = RName & "は" & LName & "に" & Damage & "点のダメージを与えた。"
-                SentenceWrite(Message)
+                SentenceWrite(RName & "は" & LName & "に" & Damage & "点のダメージを与えた。")
                 If LRealAb = "O" And LMaxSp > 0 Then Offset(1, Damage)
             Case 3
                 RRealHp -= Damage
-                Message = LName & "は" & RName & "に" & Damage & "点のダメージを与えた。"
-                SentenceWrite(Message)
+                SentenceWrite(LName & "は" & RName & "に" & Damage & "点のダメージを与えた。")
                 LRealHp -= Damage2
-                Message = "同時に、" & RName & "は" & LName & "に" & Damage2 & "点のダメージを与えた。"
-                SentenceWrite(Message)
+                SentenceWrite("同時に、" & RName & "は" & LName & "に" & Damage2 & "点のダメージを与えた。")
                 ' Each fighter offsets the damage it received: Damage2 for the left fighter,
                 ' Damage for the right.
                 If LRealAb = "O" And LMaxSp > 0 Then Offset(1, Damage2)
@@ -270,7 +264,6 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub DeadCheck()
-        Dim Message As String
         If GameMode = 1 Then
             ' Revival runs before the defeat checks, so a revived fighter is not reported as
             ' defeated.
@@ -278,22 +271,19 @@ Partial Public Class MainForm
             If RRealHp <= 0 And RMaxHp > 0 And RRealAb = "R" Then Revival(2)
             ParameterCalculation()
             If LRealHp <= 0 And RRealHp <= 0 Then
-                Message = "両者は同時に力尽きた。"
-                SentenceWrite(Message)
+                SentenceWrite("両者は同時に力尽きた。")
                 GameMode = 2
                 MainButton.Enabled = False
                 TurnSkipButton.Enabled = False
             Else
                 If LRealHp <= 0 Then
-                    Message = LName & "は力尽きた。"
-                    SentenceWrite(Message)
+                    SentenceWrite(LName & "は力尽きた。")
                     GameMode = 2
                     MainButton.Enabled = False
                     TurnSkipButton.Enabled = False
                 End If
                 If RRealHp <= 0 Then
-                    Message = RName & "は力尽きた。"
-                    SentenceWrite(Message)
+                    SentenceWrite(RName & "は力尽きた。")
                     GameMode = 2
                     MainButton.Enabled = False
                     TurnSkipButton.Enabled = False
@@ -327,7 +317,7 @@ Partial Public Class MainForm
 
 #Region "アビリティサブルーチン"
     Private Sub Absorb(Player As Long)
-        Dim Debt As Long, Message As String
+        Dim Debt As Long
         ' Heals by the damage just dealt, capped at max HP, and reports only the HP actually
         ' gained. For example, with HP 90, max 100 and Damage 25, HP becomes 100 and 10 is
         ' reported.
@@ -339,8 +329,7 @@ Partial Public Class MainForm
                     Debt -= LRealHp - LMaxHp
                     LRealHp = LMaxHp
                 End If
-                Message = LName & "のHPが" & Debt & "点回復した。"
-                SentenceWrite(Message)
+                SentenceWrite(LName & "のHPが" & Debt & "点回復した。")
             Case 2
                 ' On a simultaneous turn the right fighter dealt Damage2, not Damage.
                 If AttackPlayer = 3 Then Debt = Damage2
@@ -349,8 +338,7 @@ Partial Public Class MainForm
                     Debt -= RRealHp - RMaxHp
                     RRealHp = RMaxHp
                 End If
-                Message = RName & "のHPが" & Debt & "点回復した。"
-                SentenceWrite(Message)
+                SentenceWrite(RName & "のHPが" & Debt & "点回復した。")
         End Select
     End Sub
 
