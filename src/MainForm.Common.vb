@@ -224,7 +224,7 @@ Partial Public Class MainForm
                     ' Z triples speed only at exactly full HP, otherwise it scales with HP like
                     ' the default.
                     If LMaxHp = LRealHp Then
-                        LRealSp = Math.Ceiling(CDec(LMaxSp * 3))
+                        LRealSp = Math.Ceiling(LMaxSp * 3)
                     Else
                         LRealSp = Math.Ceiling(LRealHp / LMaxHp * LMaxSp)
                     End If
@@ -276,7 +276,7 @@ Partial Public Class MainForm
                     Exit Sub
                 Case "Z"
                     If RMaxHp = RRealHp Then
-                        RRealSp = Math.Ceiling(CDec(RMaxSp * 3))
+                        RRealSp = Math.Ceiling(RMaxSp * 3)
                         Exit Sub
                     Else
                         RRealSp = Math.Ceiling(RRealHp / RMaxHp * RMaxSp)
@@ -411,7 +411,7 @@ Partial Public Class MainForm
 
         '画像を非表示にする
         If GameMode = 5 Then
-            StatusButtonSwitch(0)
+            StatusButtonSwitch(False)
         End If
 
         'ボタン表示処理サブルーチン
