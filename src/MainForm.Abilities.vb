@@ -56,20 +56,20 @@ Partial Public Class MainForm
     ''' Damage2.
     ''' </summary>
     Private Sub Berserker(Player As Long)
-        Dim DamageDevice As Long
-        DamageDevice = Damage
+        Dim RecoilDamage As Long
+        RecoilDamage = Damage
         Select Case Player
             Case 1
-                DamageDevice = Math.Ceiling(DamageDevice * 0.5)
-                LRealHp -= DamageDevice
-                SentenceWrite(LName & "は反動で" & DamageDevice & "点のダメージを受けた。")
+                RecoilDamage = Math.Ceiling(RecoilDamage * 0.5)
+                LRealHp -= RecoilDamage
+                SentenceWrite(LName & "は反動で" & RecoilDamage & "点のダメージを受けた。")
             Case 2
                 If AttackPlayer = 3 Then
-                    DamageDevice = Damage2
+                    RecoilDamage = Damage2
                 End If
-                DamageDevice = Math.Ceiling(DamageDevice * 0.5)
-                RRealHp -= DamageDevice
-                SentenceWrite(RName & "は反動で" & DamageDevice & "点のダメージを受けた。")
+                RecoilDamage = Math.Ceiling(RecoilDamage * 0.5)
+                RRealHp -= RecoilDamage
+                SentenceWrite(RName & "は反動で" & RecoilDamage & "点のダメージを受けた。")
         End Select
     End Sub
     ''' <summary>
@@ -502,10 +502,10 @@ Partial Public Class MainForm
         End If
 
         If StepTimes = 0 Then
-            EnemyNumber2 = {"Werewolf", "Dog", "Bear", "Dragon", "Faerie", "Horse", "Gargoyle", "Eagle", "Monkey"}
+            EnemyOrder = {"Werewolf", "Dog", "Bear", "Dragon", "Faerie", "Horse", "Gargoyle", "Eagle", "Monkey"}
             ' Ordering by a fresh Guid per element shuffles the nine names once per run; later
             ' steps walk this order, so each regular monster appears once.
-            EnemyNumber2 = EnemyNumber2.OrderBy(Function(i) Guid.NewGuid).ToArray()
+            EnemyOrder = EnemyOrder.OrderBy(Function(i) Guid.NewGuid).ToArray()
             EnemyPicture.Visible = True
         End If
         StepTimes += 1
@@ -527,7 +527,7 @@ Partial Public Class MainForm
         ' step 11 is TheWorld. From step 12 on no case matches, so the enemy keeps the name "Null"
         ' and zero stats.
         If StepTimes < 10 Then
-            EnemyType = EnemyNumber2(StepTimes - 1)
+            EnemyType = EnemyOrder(StepTimes - 1)
         End If
 
         If StepTimes = 10 Then

@@ -61,7 +61,7 @@ Partial Class MainForm
     Private DPAb As String
     Private Damage As Long
     Private Damage2 As Long
-    Private EnemyNumber2 As String()
+    Private EnemyOrder As String()
     Private StepTimes As Integer
     Private FaceLocation As String
 

@@ -127,10 +127,10 @@ Partial Public Class MainForm
         ' The afterword is written as Shift_JIS. Passing False to the writer overwrites the file
         ' rather than appending to it.
         Dim ShiftJISencoding As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
-        Dim FileStream As New System.IO.StreamWriter("あとがき.txt", False, ShiftJISencoding)
+        Dim Writer As New System.IO.StreamWriter("あとがき.txt", False, ShiftJISencoding)
         ' The lines inside the text are joined with a bare carriage return. Only the final
         ' WriteLine adds the system line ending.
-        FileStream.WriteLine("完全クリアおめでとうございます！" & vbCr &
+        Writer.WriteLine("完全クリアおめでとうございます！" & vbCr &
             "風変わりな文章や絵ですが、よくぞクリアしてくれました。" & vbCr &
             "なかなかの難度だったと思いますが、クリアしてもらえて嬉しいです。" & vbCr &
             vbCr &
@@ -148,7 +148,7 @@ Partial Public Class MainForm
             vbCr &
             vbCr &
             "sellarex")
-        FileStream.Close()
+        Writer.Close()
     End Sub
 
     Private Sub TowerClimb()
