@@ -133,7 +133,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Keeps 70 % rounded up: 15 becomes 11.
     ''' </summary>
-    Private Sub Difence(Player As Long)
+    Private Sub Defence(Player As Long)
         Select Case Player
             Case 1
                 Damage = Math.Ceiling(Damage * 0.7)

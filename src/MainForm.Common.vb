@@ -497,7 +497,7 @@ Partial Public Class MainForm
             ' Phases 1 to 4 run for the first attacker and 6 to 9 for the second, once phase 5 has
             ' swapped attackers.
             Case = 1, = 6
-                ImmitationFase()
+                ImitationFase()
             Case = 2, = 7
                 PreAttackFase()
             Case = 3, = 8

@@ -90,7 +90,7 @@ Partial Public Class MainForm
         If Sentence = "" Then FaseSelect()
     End Sub
 
-    Private Sub ImmitationFase()
+    Private Sub ImitationFase()
 
         Select Case AttackPlayer
             Case 1
@@ -135,22 +135,22 @@ Partial Public Class MainForm
             Case 1
                 If PAb = "C" Then Confuse(AttackPlayer)
                 If PAb = "T" Then Trample(AttackPlayer)
-                If DPAb = "D" Then Difence(AttackPlayer)
+                If DPAb = "D" Then Defence(AttackPlayer)
                 If DPAb = "V" Then Vigilance(AttackPlayer)
             Case 2
                 If PAb = "C" Then Confuse(AttackPlayer)
                 If PAb = "T" Then Trample(AttackPlayer)
-                If DPAb = "D" Then Difence(AttackPlayer)
+                If DPAb = "D" Then Defence(AttackPlayer)
                 If DPAb = "V" Then Vigilance(AttackPlayer)
             Case 3
                 If LRealAb = "C" Then Confuse(1)
                 If RRealAb = "C" Then Confuse(2)
                 If LRealAb = "T" Then Trample(1)
                 If RRealAb = "T" Then Trample(2)
-                ' Difence and Vigilance take the attacker's number. So the right fighter's D or V
+                ' Defence and Vigilance take the attacker's number. So the right fighter's D or V
                 ' is passed as 1.
-                If RRealAb = "D" Then Difence(1)
-                If LRealAb = "D" Then Difence(2)
+                If RRealAb = "D" Then Defence(1)
+                If LRealAb = "D" Then Defence(2)
                 If RRealAb = "V" Then Vigilance(1)
                 If LRealAb = "V" Then Vigilance(2)
         End Select
